@@ -1,0 +1,57 @@
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CheckGameRunning As Timer
+    Friend WithEvents TabControl1 As TabControl
+    Friend WithEvents TabPage1 As TabPage
+    Friend WithEvents TabPage2 As TabPage
+    Friend WithEvents TabPage4 As TabPage
+    Friend WithEvents TabPage5 As TabPage
+    Friend WithEvents Label4 As Label
+    Friend WithEvents TextBox1 As TextBox
+    Friend WithEvents GroupBox2 As GroupBox
+    Friend WithEvents ColorDialog1 As ColorDialog
+    Friend WithEvents ColorDialog2 As ColorDialog
+    Friend WithEvents TabControl2 As TabControl
+    Friend WithEvents TabPage6 As TabPage
+    Friend WithEvents TabPage7 As TabPage
+    Friend WithEvents TabPage8 As TabPage
+    Friend WithEvents TextBox2 As TextBox
+    Friend WithEvents CheckBox5 As CheckBox
+    Friend WithEvents CheckBox6 As CheckBox
+    Friend WithEvents CheckBox7 As CheckBox
+    Friend WithEvents CheckBox8 As CheckBox
+    Friend WithEvents CheckBox11 As CheckBox
+    Friend WithEvents CheckBox9 As CheckBox
+    Friend WithEvents ColorDialog3 As ColorDialog
+    Friend WithEvents Label3 As Label
+    Friend WithEvents CheckBox13 As CheckBox
+    Friend WithEvents TextBox3 As TextBox
+    Friend WithEvents Label13 As Label
+    Friend WithEvents PictureBox2 As PictureBox
+    Friend WithEvents Label6 As Label
+    Friend WithEvents GroupBox5 As GroupBox
+    Friend WithEvents GroupBox4 As GroupBox
+    Friend WithEvents TrackBar2 As TrackBar
+    Friend WithEvents CheckBox3 As CheckBox
+    Friend WithEvents CheckBox16 As CheckBox
+    Friend WithEvents CheckBox17 As CheckBox
+    Friend WithEvents CheckBox18 As CheckBox
+    Friend WithEvents GroupBox6 As GroupBox
+    Friend WithEvents GroupBox7 As GroupBox
+    Friend WithEvents CheckBox21 As CheckBox
+    Friend WithEvents CheckBox20 As CheckBox
+    Friend WithEvents GroupBox8 As GroupBox
+    Friend WithEvents TrackBar3 As TrackBar
+    Friend WithEvents CheckBox22 As CheckBox
+    Friend WithEvents TextBox4 As TextBox
+    Friend WithEvents CheckBox23 As CheckBox
+    Friend WithEvents TextBox5 As TextBox
+    Friend WithEvents TrackBar4 As TrackBar
+    Friend WithEvents CheckBox25 As CheckBox
+    Friend WithEvents CheckBox26 As CheckBox
+    Friend WithEvents CheckBox28 As CheckBox
+    Friend WithEvents CheckBox29 As CheckBox
+    Friend WithEvents Button1 As Button
+    Friend WithEvents Button2 As Button
+End Class

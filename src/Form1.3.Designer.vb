@@ -1,0 +1,50 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CheckBox123 As CheckBox
+    Friend WithEvents TextBox14 As TextBox
+    Friend WithEvents CheckBox12 As CheckBox
+    Friend WithEvents CheckBox99 As CheckBox
+    Friend WithEvents halo3odsthudcolor As ColorDialog
+    Friend WithEvents CheckBox106 As CheckBox
+    Friend WithEvents CheckBox38 As CheckBox
+    Friend WithEvents CheckBox40 As CheckBox
+    Friend WithEvents CheckBox46 As CheckBox
+    Friend WithEvents CheckBox47 As CheckBox
+    Friend WithEvents CheckBox52 As CheckBox
+    Friend WithEvents CheckBox57 As CheckBox
+    Friend WithEvents CheckBox42 As CheckBox
+    Friend WithEvents halo3odstinfshields As Timer
+    Friend WithEvents CheckBox61 As CheckBox
+    Friend WithEvents Label27 As Label
+    Friend WithEvents ComboBox5 As ComboBox
+    Friend WithEvents TrackBar14 As TrackBar
+    Friend WithEvents PictureBox4 As PictureBox
+    Friend WithEvents TabPage12 As TabPage
+    Friend WithEvents GroupBox11 As GroupBox
+    Friend WithEvents CheckBox27 As CheckBox
+    Friend WithEvents CheckBox80 As CheckBox
+    Friend WithEvents CheckBox84 As CheckBox
+    Friend WithEvents CheckBox89 As CheckBox
+    Friend WithEvents GroupBox12 As GroupBox
+    Friend WithEvents CheckBox90 As CheckBox
+    Friend WithEvents CheckBox92 As CheckBox
+    Friend WithEvents CheckBox93 As CheckBox
+    Friend WithEvents CheckBox96 As CheckBox
+    Friend WithEvents CheckBox97 As CheckBox
+    Friend WithEvents CheckBox102 As CheckBox
+    Friend WithEvents CheckBox103 As CheckBox
+    Friend WithEvents CheckBox104 As CheckBox
+    Friend WithEvents CheckBox107 As CheckBox
+    Friend WithEvents CheckBox115 As CheckBox
+    Friend WithEvents CheckBox116 As CheckBox
+    Friend WithEvents CheckBox122 As CheckBox
+    Friend WithEvents CheckBox126 As CheckBox
+    Friend WithEvents GroupBox20 As GroupBox
+    Friend WithEvents TrackBar15 As TrackBar
+    Friend WithEvents TextBox17 As TextBox
+    Friend WithEvents CheckBox128 As CheckBox
+    Friend WithEvents TrackBar16 As TrackBar
+    Friend WithEvents CheckBox129 As CheckBox
+    Friend WithEvents TextBox18 As TextBox
+End Class
