@@ -756,13 +756,110 @@ ByVal e As System.EventArgs)
 
     End Sub
 
-    Private Sub Button7_Click_8(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button7_Click_8(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+        Halo_2_Skulls.Show()
     End Sub
 
-    Private Sub Button8_Click_3(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button8_Click_3(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+        Halo_CE_Skulls.Show()
     End Sub
 
     Private Sub TextBox10_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox10.TextChanged
 
+    End Sub
+
+    ''' <summary>
+    ''' Sets Label2 to Active while a process named in ComboBox1 runs, else to Searching.... Only a
+    ''' change of text raises Label2_TextChanged, so each state is logged once.
+    ''' </summary>
+    Private Sub CheckGameRunning_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckGameRunning.Tick
+        If Process.GetProcessesByName(ComboBox1.Text).Length > 0 Then
+            Label2.Text = "Active"
+        Else
+            Label2.Text = "Searching..."
+        End If
+    End Sub
+
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
+        Edit_Tabs.Show()
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Me.Close()
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Me.WindowState = FormWindowState.Minimized
+    End Sub
+
+    ''' <summary>
+    ''' Drag the borderless window by Label18 or Label3: x and y hold the cursor's offset from the
+    ''' form's top-left corner, captured on mouse down, and a left-button move keeps that point
+    ''' under the cursor.
+    ''' </summary>
+    Dim newpoint As New Point
+    Dim x As Integer
+    Dim y As Integer
+    Private Sub Label18_MouseDown(ByVal sender As System.Object, ByVal e As MouseEventArgs) Handles Label18.MouseDown, Label3.MouseDown
+        x = (MousePosition.X - Me.Location.X)
+        y = (MousePosition.Y - Me.Location.Y)
+    End Sub
+    Private Sub Label18_MouseMove(ByVal sender As System.Object, ByVal e As MouseEventArgs) Handles Label18.MouseMove, Label3.MouseMove
+        If e.Button = Windows.Forms.MouseButtons.Left Then
+            newpoint = MousePosition
+            newpoint.X -= x
+            newpoint.Y -= y
+            Me.Location = newpoint
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Feeds TextBox4, whose TextChanged handler performs the write.
+    ''' </summary>
+    Private Sub TrackBar3_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar3.Scroll
+        TextBox4.Text = TrackBar3.Value
+    End Sub
+
+    ''' <summary>
+    ''' Writes TextBox4's value as an integer at the address CheckBox22 uses, only while it is
+    ''' checked.
+    ''' </summary>
+    Private Sub TextBox4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox4.TextChanged
+        m.OpenProcess(ComboBox1.Text)
+        If CheckBox22.Checked = True Then
+            m.WriteMemory("halo1.dll+2998448", "int", TextBox4.Text)
+        End If
+        m.CloseProcess()
+    End Sub
+
+    ''' <summary>
+    ''' Applies the tabs that Edit_Tabs saved: each page whose setting is False is removed, so the
+    ''' window matches Edit_Tabs' boxes.
+    ''' </summary>
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        If My.Settings.showwelcome = False Then
+            TabControl1.TabPages.Remove(TabPage1)
+        End If
+        If My.Settings.showconsole = False Then
+            TabControl1.TabPages.Remove(TabPage9)
+        End If
+        If My.Settings.haloreachtab = False Then
+            TabControl2.TabPages.Remove(TabPage6)
+        End If
+        If My.Settings.halocetab = False Then
+            TabControl2.TabPages.Remove(TabPage7)
+        End If
+        If My.Settings.halo2tab = False Then
+            TabControl2.TabPages.Remove(TabPage8)
+        End If
+        If My.Settings.halo3tab = False Then
+            TabControl2.TabPages.Remove(TabPage10)
+        End If
+        If My.Settings.h3odsttab = False Then
+            TabControl2.TabPages.Remove(TabPage3)
+        End If
+        If My.Settings.halo4tab = False Then
+            TabControl2.TabPages.Remove(TabPage12)
+        End If
     End Sub
 End Class
