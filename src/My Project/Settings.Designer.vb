@@ -32,6 +32,8 @@ Namespace My
             End Get
         End Property
 
+        'Each colour also raises its own Changed event, which is what Mono's bindings listen for, so
+        'a colour set through one window's binding reaches every window bound to it.
         <Global.System.Configuration.UserScopedSettingAttribute(),
          Global.System.Configuration.DefaultSettingValueAttribute("28, 28, 32")>
         Public Property primarybackcolor() As Global.System.Drawing.Color
@@ -40,8 +42,11 @@ Namespace My
             End Get
             Set(value As Global.System.Drawing.Color)
                 Me("primarybackcolor") = value
+                RaiseEvent primarybackcolorChanged(Me, Global.System.EventArgs.Empty)
             End Set
         End Property
+
+        Public Event primarybackcolorChanged As Global.System.EventHandler
 
         <Global.System.Configuration.UserScopedSettingAttribute(),
          Global.System.Configuration.DefaultSettingValueAttribute("45, 45, 52")>
@@ -51,8 +56,11 @@ Namespace My
             End Get
             Set(value As Global.System.Drawing.Color)
                 Me("secondarybackcolor") = value
+                RaiseEvent secondarybackcolorChanged(Me, Global.System.EventArgs.Empty)
             End Set
         End Property
+
+        Public Event secondarybackcolorChanged As Global.System.EventHandler
 
         <Global.System.Configuration.UserScopedSettingAttribute(),
          Global.System.Configuration.DefaultSettingValueAttribute("230, 230, 230")>
@@ -62,8 +70,11 @@ Namespace My
             End Get
             Set(value As Global.System.Drawing.Color)
                 Me("textforcolor") = value
+                RaiseEvent textforcolorChanged(Me, Global.System.EventArgs.Empty)
             End Set
         End Property
+
+        Public Event textforcolorChanged As Global.System.EventHandler
 
         <Global.System.Configuration.UserScopedSettingAttribute(),
          Global.System.Configuration.DefaultSettingValueAttribute("True")>
