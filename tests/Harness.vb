@@ -9,7 +9,7 @@ Friend Module Harness
     ''' <summary>Where the stand-in's pointers at halo1.dll+02886470 and halo2.dll+018172B0 lead.</summary>
     Friend Const Target As Long = &H3000000
     Friend ReadOnly Repo As String = Path.GetFullPath(Path.Combine(Path.GetDirectoryName(GetType(Harness).Assembly.Location), "..", "..", "..", ".."))
-    Friend ReadOnly Scratch As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "toolbox-tests-" & Process.GetCurrentProcess().Id)).FullName
+    Friend ReadOnly Scratch As String = Path.Combine(Path.GetTempPath(), "toolbox-tests")
     Private ReadOnly work As New Collections.Concurrent.BlockingCollection(Of Action)
     Private ReadOnly ui As Threading.Thread = StartUi()
 
@@ -34,7 +34,9 @@ Friend Module Harness
         thread.IsBackground = True
         thread.SetApartmentState(Threading.ApartmentState.STA)
         thread.Start()
-        Directory.SetCurrentDirectory(Scratch)
+        StopGame()
+        If Directory.Exists(Scratch) Then Directory.Delete(Scratch, True)
+        Directory.SetCurrentDirectory(Directory.CreateDirectory(Scratch).FullName)
         AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() StopGame()
         Return thread
     End Function
@@ -148,11 +150,13 @@ Friend Module Harness
         Raise(bar, "Scroll")
     End Sub
 
-    Friend Sub Xdotool(args As String)
-        Using tool = Process.Start(New ProcessStartInfo("xdotool", args) With {.UseShellExecute = False})
+    Friend Function Xdotool(args As String) As String
+        Using tool = Process.Start(New ProcessStartInfo("xdotool", args) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Dim output = tool.StandardOutput.ReadToEnd()
             tool.WaitForExit()
+            Return output
         End Using
-    End Sub
+    End Function
 
     ''' <summary>Holds key down on the X server while body runs, as a user holds it.</summary>
     Friend Sub Hold(key As String, body As Action)

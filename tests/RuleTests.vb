@@ -248,4 +248,26 @@ Public Class RuleTests
                 Assert.Equal(before, sums())
             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub ClosingTheProgramSavesEverySetting()
+        Dim data = Directory.CreateDirectory(Path.Combine(Scratch, "data")).FullName
+        Dim start As New ProcessStartInfo("mono", """" & GetType(Global.Halo_MCC_Toolbox.Form1).Assembly.Location & """") With {.UseShellExecute = False}
+        start.EnvironmentVariables("XDG_DATA_HOME") = data
+        Dim others = Xdotool("search --onlyvisible --name ^Form1$").Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Using program = Process.Start(start)
+            Dim window = ""
+            Assert.True(Threading.SpinWait.SpinUntil(Function()
+                                                         window = Xdotool("search --onlyvisible --name ^Form1$").Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Except(others).FirstOrDefault()
+                                                         Return window IsNot Nothing
+                                                     End Function, 30000))
+            Assert.True(Threading.SpinWait.SpinUntil(Function()
+                                                         Process.Start("wmctrl", "-i -c " & window).WaitForExit()
+                                                         Return program.WaitForExit(2000)
+                                                     End Function, 30000))
+        End Using
+        Dim saved = File.ReadAllText(Directory.GetFiles(data, "user.config", SearchOption.AllDirectories).Single())
+        Assert.Contains("primarybackcolor", saved)
+        Assert.DoesNotMatch("<value>\s*</value>", saved)
+    End Sub
 End Class

@@ -18,6 +18,15 @@ Namespace My
             End If
         End Sub
 
+        'Mono saves an empty value for a setting still at its default, which reads back as an empty
+        'colour; setting each value to itself first has it save the real one.
+        Protected Overrides Sub OnSettingsSaving(sender As Object, e As Global.System.ComponentModel.CancelEventArgs)
+            For Each value As Global.System.Configuration.SettingsPropertyValue In Me.PropertyValues
+                value.PropertyValue = value.PropertyValue
+            Next
+            MyBase.OnSettingsSaving(sender, e)
+        End Sub
+
         Public Shared ReadOnly Property [Default]() As MySettings
             Get
                 If Not addedHandler Then
