@@ -71,13 +71,12 @@ Public Class JobTests
     Public Sub ThemeColoursReachTheirSettingsAndOtherWindows()
         Run(Sub()
                 Dim f = Fresh()
-                Dim colours = Function() {Settings.primarybackcolor, Settings.secondarybackcolor, Settings.textforcolor}
                 Reveal(f.Button10).PerformClick()
                 Dim other = Forms.Edit_Tabs
                 Pick(f.Button3, f.ColorDialog1, Color.Red)
                 Pick(f.Button4, f.ColorDialog2, Color.Green)
                 Pick(f.Button5, f.ColorDialog3, Color.Blue)
-                Assert.Equal({Color.Red, Color.Green, Color.Blue}, colours())
+                Assert.Equal({Color.Red, Color.Green, Color.Blue}, {Settings.primarybackcolor, Settings.secondarybackcolor, Settings.textforcolor})
                 Assert.Equal({Color.Red, Color.Green, Color.Blue}, {other.Panel1.BackColor, other.BackColor, other.Button3.ForeColor})
             End Sub)
     End Sub
