@@ -131,8 +131,8 @@ Friend Module Harness
     End Function
 
     ''' <summary>Raises a control's event as a user's action does, through its On method.</summary>
-    Friend Sub Raise(control As Control, name As String, Optional args As EventArgs = Nothing)
-        control.GetType().GetMethod("On" & name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(control, {If(args, EventArgs.Empty)})
+    Friend Sub Raise(control As Control, name As String)
+        control.GetType().GetMethod("On" & name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(control, {EventArgs.Empty})
     End Sub
 
     ''' <summary>Brings control's tab pages to the front, as a user does before using it.</summary>
