@@ -741,6 +741,7 @@ ByVal e As System.EventArgs)
                 ListBox1.Items.Add("1.1955.0.0 expected! Some or all features may not work")
                 ListBox1.Items.Add("")
             End If
+            m.CloseProcess()
 
         End If
 
