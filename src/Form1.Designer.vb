@@ -359,10 +359,10 @@ Partial Class Form1
         Panel1.SuspendLayout()
         Panel2.SuspendLayout()
         SuspendLayout()
-        InitializeComponentPart2()
-        InitializeComponentPart3()
-        InitializeComponentPart4()
-        InitializeComponentPart5()
+        InitializeFrameAndTabs()
+        InitializeGameTabs()
+        InitializeConsoleAndSettingsTabs()
+        InitializeTimersAndForm()
     End Sub
 
 End Class

@@ -36,7 +36,7 @@ Partial Class Form1
     End Function
 
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart2()
+    Private Sub InitializeFrameAndTabs()
         ' 
         ' Panel1
         ' 
@@ -197,7 +197,7 @@ Partial Class Form1
     End Sub
 
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart3()
+    Private Sub InitializeGameTabs()
         ' 
         ' TabPage6
         ' 
@@ -556,7 +556,7 @@ Partial Class Form1
     End Sub
 
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart4()
+    Private Sub InitializeConsoleAndSettingsTabs()
         ' 
         ' TabPage9
         ' 
@@ -837,7 +837,7 @@ Partial Class Form1
     End Sub
 
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart5()
+    Private Sub InitializeTimersAndForm()
         ' 
         ' CheckGameRunning
         ' 
