@@ -17,24 +17,6 @@ Partial Class Form1
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' One Mem for every handler of this form. Each handler opens the process, writes and closes
-    ''' it again.
-    ''' </summary>
-    Dim m As Memory.Mem = New Memory.Mem
-
-    ''' <summary>
-    ''' Windows' key state query: the high bit is set while the key is down.
-    ''' </summary>
-    Public Declare Function GetAsyncKeyState Lib "user32" (ByVal vKey As Integer) As Short
-
-    ''' <summary>
-    ''' The file version of the main module of the running process named name.
-    ''' </summary>
-    Private Function GetFileVersionInfo(ByVal name As String) As String
-        Return Process.GetProcessesByName(name)(0).MainModule.FileVersionInfo.FileVersion
-    End Function
-
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeFrameAndTabs()
         ' 

@@ -4,6 +4,24 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
+    ''' One Mem for every handler of this form. Each handler opens the process, writes and closes
+    ''' it again.
+    ''' </summary>
+    Dim m As New Mem
+
+    ''' <summary>
+    ''' Windows' key state query: the high bit is set while the key is down.
+    ''' </summary>
+    Public Declare Function GetAsyncKeyState Lib "user32" (ByVal vKey As Integer) As Short
+
+    ''' <summary>
+    ''' The file version of the main module of the running process named name.
+    ''' </summary>
+    Private Function GetFileVersionInfo(ByVal name As String) As String
+        Return Process.GetProcessesByName(name)(0).MainModule.FileVersionInfo.FileVersion
+    End Function
+
+    ''' <summary>
     ''' Applies game tweaks from one form. Each checkbox or text box handler opens the process named
     ''' in ComboBox1, writes floats, integers or byte runs into its memory through the Memory.dll
     ''' object m, then closes it again, so no process handle outlives a single event. Trackbars copy
