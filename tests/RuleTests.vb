@@ -1,5 +1,6 @@
 ''' <summary>
-''' The rules, branches and error paths that the jobs rest on, related cases grouped.
+''' The rules under each job: restore values, patches, skulls, console commands, detection, hotkeys,
+''' Edit Tabs and settings, and what happens with empty text or no game.
 ''' </summary>
 Public Class RuleTests
     <Theory>
